@@ -1,0 +1,116 @@
+Public Class effects
+    Dim workBmp As Bitmap
+    Dim selstrt As Point
+    Dim selrect As Rectangle
+
+    Public Sub New()
+        InitializeComponent()
+        AddHandler Button_crop.Click, AddressOf Button_Crop_Click
+    End Sub
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs)
+        Panel1.AutoScroll = True
+        Panel1.BackColor = Color.White
+        Panel1.BorderStyle = BorderStyle.FixedSingle
+        ' Fixing the size makes the panel scroll instead of growing when an image is larger.
+        Panel1.MaximumSize = Panel1.Size
+        PictureBox1.Size = Panel1.ClientSize
+        PictureBox1.SizeMode = PictureBoxSizeMode.AutoSize
+        PictureBox1.BackColor = Color.Transparent
+    End Sub
+
+    Private Sub Button_Open_Click(sender As Object, e As EventArgs) Handles button_Open.Click
+        Dim strf As OpenFileDialog = New OpenFileDialog
+        strf.Title = "Open Image..."
+        strf.Multiselect = False
+        strf.Filter = "Image Files|*.jpg;*.bmp;*.png;*.gif"
+        If strf.ShowDialog = Windows.Forms.DialogResult.OK Then
+            PictureBox1.Image = Bitmap.FromFile(strf.FileName)
+            TextBox_Width.Text = PictureBox1.Image.Width.ToString
+            TextBox_Height.Text = PictureBox1.Image.Height.ToString
+        End If
+    End Sub
+
+    Private Sub Button_SaveAs_Click(sender As Object, e As EventArgs) Handles button_saveas.Click
+        If Not PictureBox1.Image Is Nothing Then
+            Dim strf As SaveFileDialog = New SaveFileDialog
+            strf.Title = "Save Image..."
+            strf.FileName = "Untitled"
+            strf.Filter = "Jpg|*.jpg|Bmp|*.bmp|Png|*.png|Gif|*.gif"
+            If strf.ShowDialog = Windows.Forms.DialogResult.OK Then
+                ' FilterIndex starts at 1 and follows the filter order above. The format comes
+                ' from the chosen filter, not from the typed extension.
+                Select Case strf.FilterIndex
+                    Case 1
+                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Jpeg)
+                    Case 2
+                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Bmp)
+                    Case 3
+                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Png)
+                    Case Else
+                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Gif)
+                End Select
+            End If
+        End If
+    End Sub
+
+    Private Sub Button_Rotate_Click(ByVal sender As Object, ByVal e As EventArgs) Handles button_Rotate.Click
+        If Not PictureBox1.Image Is Nothing Then
+            ' RotateFlip changes the image in place, so the box does not repaint until Refresh is
+            ' called below.
+            PictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
+
+            ' A quarter turn swaps width and height, so the box is resized to match. For example,
+            ' 800x600 becomes 600x800.
+            Dim msize As Size = New Size(PictureBox1.Image.Width, PictureBox1.Image.Height)
+            PictureBox1.Size = msize
+
+            PictureBox1.Refresh()
+            TextBox_Width.Text = PictureBox1.Image.Width.ToString
+            TextBox_Height.Text = PictureBox1.Image.Height.ToString
+        End If
+    End Sub
+
+    Private Sub Button_FlipH_Click(sender As Object, e As EventArgs) Handles Button_fliph.Click
+        If Not PictureBox1.Image Is Nothing Then
+            PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
+            PictureBox1.Refresh()
+        End If
+    End Sub
+
+    Private Sub Button_FlipV_Click(sender As Object, e As EventArgs) Handles Button_flipv.Click
+        If Not PictureBox1.Image Is Nothing Then
+            ' Rotating a half turn and then mirroring across gives the same result as a plain
+            ' up-and-down mirror.
+            PictureBox1.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
+            PictureBox1.Refresh()
+        End If
+    End Sub
+
+    Private Sub Button_Resize_Click(sender As Object, e As EventArgs) Handles Button_resize.Click
+        Dim h, w As Integer
+        ' TryParse leaves the value at 0 for text such as "w", so the check below skips the
+        ' resize.
+        Integer.TryParse(TextBox_Width.Text, w)
+        Integer.TryParse(TextBox_Height.Text, h)
+        If w > 0 And h > 0 AndAlso PictureBox1.Image IsNot Nothing Then
+            ' The whole image is scaled to exactly w by h without keeping its proportions. The
+            ' result is kept in workBmp so closing can dispose it.
+            workBmp = New Bitmap(PictureBox1.Image, w, h)
+            PictureBox1.Image = workBmp
+        End If
+    End Sub
+
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+        If selrect.Width > 0 And selrect.Height > 0 Then
+            e.Graphics.DrawRectangle(Pens.Red, selrect)
+        End If
+    End Sub
+
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+        If Not workBmp Is Nothing Then
+            workBmp.Dispose()
+        End If
+    End Sub
+
+End Class
