@@ -1,0 +1,29 @@
+Imports System.Drawing
+Imports System.Windows.Forms
+
+''' <summary>
+''' What a shown form looks like on the display, read back from the screen.
+''' </summary>
+Public Module Screen
+    Public Function Capture(form As Form) As Bitmap
+        Application.DoEvents()
+        Dim shot As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
+        Using g = Graphics.FromImage(shot)
+            g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, shot.Size)
+        End Using
+        Return shot
+    End Function
+
+    ''' <summary>
+    ''' How many pixels of the area are not white.
+    ''' </summary>
+    Public Function Coloured(shot As Bitmap, area As Rectangle) As Integer
+        Dim count = 0
+        For x = area.Left To area.Right - 1
+            For y = area.Top To area.Bottom - 1
+                If shot.GetPixel(x, y).ToArgb() <> Color.White.ToArgb() Then count += 1
+            Next
+        Next
+        Return count
+    End Function
+End Module
