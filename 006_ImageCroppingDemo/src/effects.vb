@@ -8,7 +8,7 @@ Public Class effects
         AddHandler Button_crop.Click, AddressOf Button_Crop_Click
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Panel1.AutoScroll = True
         Panel1.BackColor = Color.White
         Panel1.BorderStyle = BorderStyle.FixedSingle
@@ -101,13 +101,42 @@ Public Class effects
         End If
     End Sub
 
-    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs)
+    Private Sub Button_Crop_Click(sender As Object, e As EventArgs)
+        If PictureBox1.Image Is Nothing Then Return
+        ' The image is shown at its own size from the box's corner, so the selection is in image
+        ' pixels; any part of it beyond the image is left out.
+        Dim area As Rectangle = Rectangle.Intersect(selrect, New Rectangle(Point.Empty, PictureBox1.Image.Size))
+        If area.Width > 0 And area.Height > 0 Then
+            ' The crop is kept in workBmp, as Resize does, so closing can dispose it.
+            workBmp = CType(PictureBox1.Image, Bitmap).Clone(area, PictureBox1.Image.PixelFormat)
+            PictureBox1.Image = workBmp
+            TextBox_Width.Text = workBmp.Width.ToString
+            TextBox_Height.Text = workBmp.Height.ToString
+            selrect = Rectangle.Empty
+        End If
+    End Sub
+
+    Private Sub PictureBox1_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
+        If e.Button = MouseButtons.Left Then
+            selstrt = e.Location
+        End If
+    End Sub
+
+    Private Sub PictureBox1_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseMove
+        If e.Button = MouseButtons.Left Then
+            ' The selection runs from where the button went down to the pointer, in either direction.
+            selrect = New Rectangle(Math.Min(selstrt.X, e.X), Math.Min(selstrt.Y, e.Y), Math.Abs(e.X - selstrt.X), Math.Abs(e.Y - selstrt.Y))
+            PictureBox1.Invalidate()
+        End If
+    End Sub
+
+    Private Sub PictureBox1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles PictureBox1.Paint
         If selrect.Width > 0 And selrect.Height > 0 Then
             e.Graphics.DrawRectangle(Pens.Red, selrect)
         End If
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         If Not workBmp Is Nothing Then
             workBmp.Dispose()
         End If

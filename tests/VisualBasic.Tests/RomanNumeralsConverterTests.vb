@@ -16,7 +16,7 @@ Public Class RomanNumeralsConverterTests
             Assert.Equal("MCMXCIV", Convert(form, "1994"))
             Assert.Equal("MMMCMXCIX", Convert(form, "3999"))
             For Each entry In {"", "4000"}
-                Dim box = MessageBoxes.Answer(Sub() Convert(form, entry))
+                Dim box = Dialogs.MessageBoxOf(Sub() Convert(form, entry))
                 Assert.Equal("Number Out of Range", box.Caption)
                 Assert.Equal("", form.lblOutput.Text)
             Next
@@ -31,10 +31,10 @@ Public Class RomanNumeralsConverterTests
             Assert.Equal("Decimal Equivalent:", form.lblOutputDesc.Text)
             Assert.Equal("1994", Convert(form, "MCMXCIV"))
             Assert.Equal("42", Convert(form, "XLII"))
-            Dim box = MessageBoxes.Answer(Sub() Convert(form, "IIII"))
+            Dim box = Dialogs.MessageBoxOf(Sub() Convert(form, "IIII"))
             Assert.Equal("Invalid Roman Numeral String", box.Caption)
             Assert.Equal("'M', 'C', 'X', or 'I' may appear no more than three times in a row.", box.Text)
-            Assert.Equal("'I' cannot follow 'IV'.", MessageBoxes.Answer(Sub() Convert(form, "IVI")).Text)
+            Assert.Equal("'I' cannot follow 'IV'.", Dialogs.MessageBoxOf(Sub() Convert(form, "IVI")).Text)
             Assert.Equal("", form.lblOutput.Text)
         End Using
     End Sub

@@ -5,7 +5,7 @@ Imports System.Windows.Forms
 ''' What a shown form looks like on the display, read back from the screen.
 ''' </summary>
 Public Module Screen
-    Public Function Capture(form As Form) As Bitmap
+    Public Function Capture(form As Control) As Bitmap
         Application.DoEvents()
         Dim shot As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
         Using g = Graphics.FromImage(shot)

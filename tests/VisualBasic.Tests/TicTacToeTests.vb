@@ -29,9 +29,9 @@ Public Class TicTacToeTests
 
     <Fact>
     Public Sub AnEmptyNameIsReportedAndTheBoardStaysClosed()
-        Assert.Equal("Please Enter name for O.", MessageBoxes.Answer(Sub() Play("", "Bob")).Text)
+        Assert.Equal("Please Enter name for O.", Dialogs.MessageBoxOf(Sub() Play("", "Bob")).Text)
         Assert.Null(Board())
-        Assert.Equal("Please Enter name for X", MessageBoxes.Answer(Sub() Play("Alice", "")).Text)
+        Assert.Equal("Please Enter name for X", Dialogs.MessageBoxOf(Sub() Play("Alice", "")).Text)
         Assert.Null(Board())
     End Sub
 
