@@ -34,7 +34,7 @@ Public Module Dialogs
     ''' Closes the message box that the action shows, and gives its caption and text.
     ''' </summary>
     Public Function MessageBoxOf(action As Action) As (Caption As String, Text As String)
-        Dim shown As (Caption As String, Text As String)
+        Dim shown As (Caption As String, Text As String) = (Nothing, Nothing)
         Answer(action,
                Sub(box)
                    ' Mono's message box keeps the prompt in this field.
