@@ -1,4 +1,5 @@
 Imports System.Drawing
+Imports System.Windows.Forms
 Imports Xunit
 Imports BarChartGenerator
 
@@ -9,7 +10,8 @@ Public Class BarChartGeneratorTests
         Dim heights = {50, 80, 110, 140, 170}
         Using form As New Form1()
             form.Show()
-            Screen.Capture(form).Dispose()
+            ' The form paints itself first, so that its own painting does not wipe out the bars.
+            Application.DoEvents()
             Dim boxes = {form.TextBox1, form.TextBox2, form.TextBox3, form.TextBox4, form.TextBox5}
             For i = 0 To 4
                 boxes(i).Text = heights(i).ToString()

@@ -2,14 +2,14 @@ Imports System.Drawing
 Imports System.Windows.Forms
 
 ''' <summary>
-''' What a shown form looks like on the display, read back from the screen.
+''' What a shown control looks like on the display, read back from the screen.
 ''' </summary>
 Public Module Screen
-    Public Function Capture(form As Control) As Bitmap
+    Public Function Capture(control As Control) As Bitmap
         Application.DoEvents()
-        Dim shot As New Bitmap(form.ClientSize.Width, form.ClientSize.Height)
+        Dim shot As New Bitmap(control.ClientSize.Width, control.ClientSize.Height)
         Using g = Graphics.FromImage(shot)
-            g.CopyFromScreen(form.PointToScreen(Point.Empty), Point.Empty, shot.Size)
+            g.CopyFromScreen(control.PointToScreen(Point.Empty), Point.Empty, shot.Size)
         End Using
         Return shot
     End Function
