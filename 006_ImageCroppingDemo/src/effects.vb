@@ -25,7 +25,11 @@ Public Class effects
         strf.Multiselect = False
         strf.Filter = "Image Files|*.jpg;*.bmp;*.png;*.gif"
         If strf.ShowDialog = Windows.Forms.DialogResult.OK Then
-            PictureBox1.Image = Bitmap.FromFile(strf.FileName)
+            ' The image is read from a copy in memory, so the file stays free to be saved over, and
+            ' the image shown before is disposed once it is replaced.
+            Dim shown As Image = PictureBox1.Image
+            PictureBox1.Image = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(strf.FileName)))
+            shown?.Dispose()
             TextBox_Width.Text = PictureBox1.Image.Width.ToString
             TextBox_Height.Text = PictureBox1.Image.Height.ToString
         End If
@@ -95,9 +99,11 @@ Public Class effects
         Integer.TryParse(TextBox_Height.Text, h)
         If w > 0 And h > 0 AndAlso PictureBox1.Image IsNot Nothing Then
             ' The whole image is scaled to exactly w by h without keeping its proportions. The
-            ' result is kept in workBmp so closing can dispose it.
+            ' result is kept in workBmp so closing can dispose it; the image it replaces is disposed.
+            Dim shown As Image = PictureBox1.Image
             workBmp = New Bitmap(PictureBox1.Image, w, h)
             PictureBox1.Image = workBmp
+            shown.Dispose()
         End If
     End Sub
 

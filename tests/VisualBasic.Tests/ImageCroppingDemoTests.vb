@@ -53,6 +53,10 @@ Public Class ImageCroppingDemoTests
         Assert.Equal("200x100 200x100", Shown())
         Assert.Equal(form.PictureBox1.Image.Size, form.PictureBox1.Size)
         Assert.Equal(Quarters().GetPixel(0, 0).ToArgb(), Pixel(0, 0))
+        ' Opening another image disposes the one shown before.
+        Dim first = form.PictureBox1.Image
+        Dialogs.ChooseFile(Sub() form.button_Open.PerformClick(), file)
+        Assert.Throws(Of ArgumentException)(Function() first.Width)
     End Sub
 
     <Fact>
