@@ -80,7 +80,7 @@ Public Class Form1
 		Else
 			' The key is uppercased before the lookup, so lowercase numerals are accepted and then
 			' stored uppercase by the text box.
-			eventArgs.Handled = (InStr("MDCLXVI", CStr(Char.ToUpper(eventArgs.KeyChar))) = 0)
+			eventArgs.Handled = (InStr("MDCLXVI", Char.ToUpper(eventArgs.KeyChar)) = 0)
 		End If
 	End Sub
 	
@@ -92,8 +92,8 @@ Public Class Form1
 	
 	Private Function ConvertToRoman(ByRef pstrDecimalNumber As String) As String
 		
-		Dim sngDigitNumber As Short
-		Dim sngDigitPosition As Short
+		Dim intDigitNumber As Short
+		Dim intDigitPosition As Short
 		Dim strDigitSymbol As String
 		Dim strDigitSuffix As String
 		Dim strDigitPrefix As String
@@ -105,17 +105,17 @@ Public Class Form1
 		ConvertToRoman = ""
 		
 		' process each digit of the numeric string from least significant to most significant
-		For sngDigitPosition = Len(pstrDecimalNumber) To 1 Step -1
+		For intDigitPosition = Len(pstrDecimalNumber) To 1 Step -1
 			
-			' sngDigitNumber holds the numeric value of the digit at the digit position
-			sngDigitNumber = Val(Mid(pstrDecimalNumber, sngDigitPosition, 1))
+			' intDigitNumber holds the numeric value of the digit at the digit position
+			intDigitNumber = Val(Mid(pstrDecimalNumber, intDigitPosition, 1))
 			
 			' strDigitSymbol holds the Roman numeral for one digit at the digit position
 			' get strDigitSymbol for current digit position
 			strDigitSymbol = Mid("IXCM", intPosition, 1)
 			
 			' note that I start by handling all digits 4 and 9 as special cases
-			Select Case sngDigitNumber
+			Select Case intDigitNumber
 				' Nine must stay before Case Is > 4, which would otherwise take it; a tens digit 9
 				' gives "X" + "C".
 				Case 9
@@ -129,7 +129,7 @@ Public Class Form1
 					strDigitPrefix = Mid("VLD", intPosition, 1)
 					' Only 5 to 8 reach here, and the unit symbol repeats digit minus five times,
 					' so 7 in the tens gives "L" + "XX".
-					strDigitSuffix = New String(CChar(strDigitSymbol), sngDigitNumber - 5)
+					strDigitSuffix = New String(CChar(strDigitSymbol), intDigitNumber - 5)
 				Case 4
 					' fours:
 					strDigitPrefix = strDigitSymbol
@@ -139,7 +139,7 @@ Public Class Form1
 				Case Else
 					' 1 to 3
 					' ones, twos, and threes:
-					strDigitPrefix = New String(CChar(strDigitSymbol), sngDigitNumber)
+					strDigitPrefix = New String(CChar(strDigitSymbol), intDigitNumber)
 					strDigitSuffix = ""
 			End Select
 			
@@ -148,7 +148,7 @@ Public Class Form1
 			
 			' increment position
 			intPosition = intPosition + 1
-		Next sngDigitPosition
+		Next intDigitPosition
 	End Function
 	
 	Private Function ConvertToDecimal(ByRef pstrRomanNumeral As String) As String
@@ -160,28 +160,28 @@ Public Class Form1
 
 		Dim intRomanNumeralValue As Short
 		Dim strRomanDigSym As String
-		Dim sngRNPos As Short
-		For sngRNPos = 1 To intLen
+		Dim intRNPos As Short
+		For intRNPos = 1 To intLen
 			
-			strRomanDigSym = Mid(pstrRomanNumeral, sngRNPos, 1)
+			strRomanDigSym = Mid(pstrRomanNumeral, intRNPos, 1)
 			' compare currently selected roman numeral digit to the symbol for the higher
 			' position unit to determine what value the digit represents
 			If strRomanDigSym = "M" Then
-				intSymbolValue(sngRNPos) = 1000
+				intSymbolValue(intRNPos) = 1000
 			ElseIf strRomanDigSym = "D" Then 
-                intSymbolValue(sngRNPos) = 500
+                intSymbolValue(intRNPos) = 500
             ElseIf strRomanDigSym = "C" Then 
-                intSymbolValue(sngRNPos) = 100
+                intSymbolValue(intRNPos) = 100
             ElseIf strRomanDigSym = "L" Then 
-                intSymbolValue(sngRNPos) = 50
+                intSymbolValue(intRNPos) = 50
             ElseIf strRomanDigSym = "X" Then 
-                intSymbolValue(sngRNPos) = 10
+                intSymbolValue(intRNPos) = 10
             ElseIf strRomanDigSym = "V" Then 
-                intSymbolValue(sngRNPos) = 5
+                intSymbolValue(intRNPos) = 5
             ElseIf strRomanDigSym = "I" Then 
-                intSymbolValue(sngRNPos) = 1
+                intSymbolValue(intRNPos) = 1
             End If
-        Next sngRNPos
+        Next intRNPos
 
         Dim i As Short
         For i = 1 To intLen
@@ -262,7 +262,7 @@ Public Class Form1
 	
 	Private Function GetSubstringCount(ByVal pstrMainString As String, ByVal pstrSubstring As String) As Integer
 		Dim intPos As Integer
-		Dim sngRetVal As Integer
+		Dim intRetVal As Integer
 		Dim intI As Integer
 		
 		If pstrMainString = "" Then
@@ -272,17 +272,17 @@ Public Class Form1
 			If intPos = 0 Then
 				GetSubstringCount = 0
 			Else
-				sngRetVal = 0
+				intRetVal = 0
 				
 				For intI = 1 To Len(pstrMainString)
 					' Every start position that matches is counted, overlaps included; for the
 					' one-letter calls here this is a plain letter count.
 					If Mid(pstrMainString, intI, Len(pstrSubstring)) = pstrSubstring Then
-						sngRetVal = sngRetVal + 1
+						intRetVal = intRetVal + 1
 					End If
 				Next intI
 				
-				GetSubstringCount = sngRetVal
+				GetSubstringCount = intRetVal
 			End If
 		End If
 	End Function
