@@ -30,32 +30,32 @@ Public Class Form1
         myBrush = New HatchBrush(HatchStyle.DashedDownwardDiagonal, Color.White, _
                                   Color.Red)
         ' Top is 250 minus the value, so bars end on the baseline: 100 fills y 150 to 250.
-        G.FillRectangle(myBrush, CSng(70), CSng(250 - p1), CSng(30), CSng(p1))
+        G.FillRectangle(myBrush, 70, 250 - p1, 30, p1)
         myBrush.Dispose()
 
 
         myBrush = New HatchBrush(HatchStyle.DarkUpwardDiagonal, Color.White, _
                                  Color.Blue)
-        G.FillRectangle(myBrush, CSng(120), CSng(250 - p2), CSng(30), CSng(p2))
+        G.FillRectangle(myBrush, 120, 250 - p2, 30, p2)
         myBrush.Dispose()
 
 
         myBrush = New HatchBrush(HatchStyle.DiagonalCross, Color.White, _
                                   Color.Green)
-        G.FillRectangle(myBrush, CSng(170), CSng(250 - p3), CSng(30), CSng(p3))
+        G.FillRectangle(myBrush, 170, 250 - p3, 30, p3)
         myBrush.Dispose()
 
 
         myBrush = New HatchBrush(HatchStyle.DashedDownwardDiagonal, Color.White, _
                                   Color.Lime)
-        G.FillRectangle(myBrush, CSng(220), CSng(250 - p4), CSng(30), CSng(p4))
+        G.FillRectangle(myBrush, 220, 250 - p4, 30, p4)
         myBrush.Dispose()
 
 
         myBrush = New HatchBrush(HatchStyle.DarkUpwardDiagonal, Color.White, _
                                 Color.Red)
 
-        G.FillRectangle(myBrush, CSng(270), CSng(250 - p5), CSng(30), CSng(p5))
+        G.FillRectangle(myBrush, 270, 250 - p5, 30, p5)
         myBrush.Dispose()
         ' Drawn last so it covers bar bottoms; x 50 to 320 spans all five.
         Using linePen As New Pen(Color.Black, 2)
