@@ -8,7 +8,7 @@ Public Class effects
         AddHandler Button_crop.Click, AddressOf Button_Crop_Click
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub effects_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Panel1.AutoScroll = True
         Panel1.BackColor = Color.White
         Panel1.BorderStyle = BorderStyle.FixedSingle
@@ -20,15 +20,15 @@ Public Class effects
     End Sub
 
     Private Sub Button_Open_Click(sender As Object, e As EventArgs) Handles button_Open.Click
-        Dim strf As OpenFileDialog = New OpenFileDialog
-        strf.Title = "Open Image..."
-        strf.Multiselect = False
-        strf.Filter = "Image Files|*.jpg;*.bmp;*.png;*.gif"
-        If strf.ShowDialog = Windows.Forms.DialogResult.OK Then
+        Dim openDialog As OpenFileDialog = New OpenFileDialog
+        openDialog.Title = "Open Image..."
+        openDialog.Multiselect = False
+        openDialog.Filter = "Image Files|*.jpg;*.bmp;*.png;*.gif"
+        If openDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' The image is read from a copy in memory, so the file stays free to be saved over, and
             ' the image shown before is disposed once it is replaced.
             Dim shown As Image = PictureBox1.Image
-            PictureBox1.Image = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(strf.FileName)))
+            PictureBox1.Image = Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(openDialog.FileName)))
             shown?.Dispose()
             TextBox_Width.Text = PictureBox1.Image.Width.ToString
             TextBox_Height.Text = PictureBox1.Image.Height.ToString
@@ -37,22 +37,22 @@ Public Class effects
 
     Private Sub Button_SaveAs_Click(sender As Object, e As EventArgs) Handles button_saveas.Click
         If Not PictureBox1.Image Is Nothing Then
-            Dim strf As SaveFileDialog = New SaveFileDialog
-            strf.Title = "Save Image..."
-            strf.FileName = "Untitled"
-            strf.Filter = "Jpg|*.jpg|Bmp|*.bmp|Png|*.png|Gif|*.gif"
-            If strf.ShowDialog = Windows.Forms.DialogResult.OK Then
+            Dim saveDialog As SaveFileDialog = New SaveFileDialog
+            saveDialog.Title = "Save Image..."
+            saveDialog.FileName = "Untitled"
+            saveDialog.Filter = "Jpg|*.jpg|Bmp|*.bmp|Png|*.png|Gif|*.gif"
+            If saveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' FilterIndex starts at 1 and follows the filter order above. The format comes
                 ' from the chosen filter, not from the typed extension.
-                Select Case strf.FilterIndex
+                Select Case saveDialog.FilterIndex
                     Case 1
-                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Jpeg)
+                        PictureBox1.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Jpeg)
                     Case 2
-                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Bmp)
+                        PictureBox1.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Bmp)
                     Case 3
-                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Png)
+                        PictureBox1.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Png)
                     Case Else
-                        PictureBox1.Image.Save(strf.FileName, Imaging.ImageFormat.Gif)
+                        PictureBox1.Image.Save(saveDialog.FileName, Imaging.ImageFormat.Gif)
                 End Select
             End If
         End If
@@ -66,8 +66,7 @@ Public Class effects
 
             ' A quarter turn swaps width and height, so the box is resized to match. For example,
             ' 800x600 becomes 600x800.
-            Dim msize As Size = New Size(PictureBox1.Image.Width, PictureBox1.Image.Height)
-            PictureBox1.Size = msize
+            PictureBox1.Size = New Size(PictureBox1.Image.Width, PictureBox1.Image.Height)
 
             PictureBox1.Refresh()
             TextBox_Width.Text = PictureBox1.Image.Width.ToString
@@ -142,7 +141,7 @@ Public Class effects
         End If
     End Sub
 
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub effects_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles MyBase.FormClosing
         If Not workBmp Is Nothing Then
             workBmp.Dispose()
         End If
