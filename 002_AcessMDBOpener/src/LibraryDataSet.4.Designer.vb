@@ -116,11 +116,11 @@ Partial Public Class LibraryDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Add管理員Row(ByVal 姓名 As String, ByVal 生日 As Date, ByVal 性別 As Boolean, ByVal 電話 As String, ByVal 住址 As String) As 管理員Row
-            Dim rowJenOrg0102Row As 管理員Row = CType(Me.NewRow,管理員Row)
+            Dim row管理員Row As 管理員Row = CType(Me.NewRow,管理員Row)
             Dim columnValuesArray() As Object = New Object() {Nothing, 姓名, 生日, 性別, 電話, 住址}
-            rowJenOrg0102Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowJenOrg0102Row)
-            Return rowJenOrg0102Row
+            row管理員Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row管理員Row)
+            Return row管理員Row
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -400,14 +400,14 @@ Partial Public Class LibraryDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Add閱覽Row(ByVal parent借書人RowBy借書人閱覽 As 借書人Row, ByVal 領證日期 As Date) As 閱覽Row
-            Dim rowJenOrg0106Row As 閱覽Row = CType(Me.NewRow,閱覽Row)
+            Dim row閱覽Row As 閱覽Row = CType(Me.NewRow,閱覽Row)
             Dim columnValuesArray() As Object = New Object() {Nothing, 領證日期}
             If (Not (parent借書人RowBy借書人閱覽) Is Nothing) Then
                 columnValuesArray(0) = parent借書人RowBy借書人閱覽(0)
             End If
-            rowJenOrg0106Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowJenOrg0106Row)
-            Return rowJenOrg0106Row
+            row閱覽Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row閱覽Row)
+            Return row閱覽Row
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -221,11 +221,11 @@ Partial Public Class LibraryDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Add職掌Row(ByVal 工作職掌 As String) As 職掌Row
-            Dim rowオ職掌Row As 職掌Row = CType(Me.NewRow,職掌Row)
+            Dim row職掌Row As 職掌Row = CType(Me.NewRow,職掌Row)
             Dim columnValuesArray() As Object = New Object() {Nothing, 工作職掌}
-            rowオ職掌Row.ItemArray = columnValuesArray
-            Me.Rows.Add(rowオ職掌Row)
-            Return rowオ職掌Row
+            row職掌Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row職掌Row)
+            Return row職掌Row
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -24,11 +24,11 @@ Partial Public Class LibraryDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Add類別Row(ByVal 分類名稱 As String) As 類別Row
-            Dim r As 類別Row = CType(Me.NewRow,類別Row)
+            Dim row類別Row As 類別Row = CType(Me.NewRow,類別Row)
             Dim columnValuesArray() As Object = New Object() {Nothing, 分類名稱}
-            r.ItemArray = columnValuesArray
-            Me.Rows.Add(r)
-            Return r
+            row類別Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row類別Row)
+            Return row類別Row
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

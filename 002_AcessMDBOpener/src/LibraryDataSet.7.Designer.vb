@@ -221,11 +221,11 @@ Partial Public Class LibraryDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Add當月借閱名單Row(ByVal 借書人 As Integer, ByVal 書籍名稱 As Integer, ByVal 月份 As String) As 當月借閱名單Row
-            Dim row当月借閱名單Row As 當月借閱名單Row = CType(Me.NewRow,當月借閱名單Row)
+            Dim row當月借閱名單Row As 當月借閱名單Row = CType(Me.NewRow,當月借閱名單Row)
             Dim columnValuesArray() As Object = New Object() {Nothing, 借書人, 書籍名稱, 月份}
-            row当月借閱名單Row.ItemArray = columnValuesArray
-            Me.Rows.Add(row当月借閱名單Row)
-            Return row当月借閱名單Row
+            row當月借閱名單Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row當月借閱名單Row)
+            Return row當月借閱名單Row
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

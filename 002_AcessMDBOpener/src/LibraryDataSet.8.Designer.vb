@@ -100,11 +100,11 @@ Partial Public Class LibraryDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Add圖書查詢Row(ByVal 書名 As String, ByVal 作者 As String, ByVal 定價 As Short, ByVal 庫存 As Short, ByVal 進價 As Integer) As 圖書查詢Row
-            Dim rowChanging As 圖書查詢Row = CType(Me.NewRow,圖書查詢Row)
+            Dim row圖書查詢Row As 圖書查詢Row = CType(Me.NewRow,圖書查詢Row)
             Dim columnValuesArray() As Object = New Object() {Nothing, 書名, 作者, 定價, 庫存, 進價}
-            rowChanging.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChanging)
-            Return rowChanging
+            row圖書查詢Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row圖書查詢Row)
+            Return row圖書查詢Row
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -392,11 +392,11 @@ Partial Public Class LibraryDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Overloads Function Add圖書借閱率的前10名Row(ByVal 書籍名稱 As Integer, ByVal 書籍借閱率 As Integer) As 圖書借閱率的前10名Row
-            Dim rowChanging As 圖書借閱率的前10名Row = CType(Me.NewRow,圖書借閱率的前10名Row)
+            Dim row圖書借閱率的前10名Row As 圖書借閱率的前10名Row = CType(Me.NewRow,圖書借閱率的前10名Row)
             Dim columnValuesArray() As Object = New Object() {書籍名稱, 書籍借閱率}
-            rowChanging.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChanging)
-            Return rowChanging
+            row圖書借閱率的前10名Row.ItemArray = columnValuesArray
+            Me.Rows.Add(row圖書借閱率的前10名Row)
+            Return row圖書借閱率的前10名Row
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
