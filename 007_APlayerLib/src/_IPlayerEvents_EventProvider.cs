@@ -31,14 +31,12 @@ namespace APlayerLib
         private void Init()
         {
         	IConnectionPoint tmpConnectionPoint = null;
-			// The bytes follow the Guid(byte[]) layout, where the first three fields are
-			// little-endian. The trailing comment gives the same id in string form.
-			Guid IID_IPlayerEvents = new Guid(new byte[] { 0xf4, 0xea, 0x01, 0x8b, 0xc4, 0x89, 0x8f, 0x41, 0xa6, 0xd3, 0x4d, 0x8e, 0x0b, 0xd3, 0xbf, 0x4f } /* 8b01eaf4-89c4-418f-a6d3-4d8e0bd3bf4f */);
+			Guid IID_IPlayerEvents = typeof(_IPlayerEvents).GUID;
             // Throws if the container has no connection point for this interface. Both fields then
             // stay null, so a later subscription tries the lookup again.
             m_ConnectionPointContainer.FindConnectionPoint(ref IID_IPlayerEvents, out tmpConnectionPoint);
             
-            m_ConnectionPoint = (IConnectionPoint)tmpConnectionPoint;
+            m_ConnectionPoint = tmpConnectionPoint;
             m_aEventSinkHelpers = new ArrayList();
         }
         
